@@ -1,0 +1,426 @@
+Partial Class Lv2Material
+    Inherits System.Windows.Forms.Form
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Name1 As System.Windows.Forms.Label
+    Friend WithEvents UnitPrice6 As System.Windows.Forms.TextBox
+    Friend WithEvents HaveCount6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Name7 As System.Windows.Forms.Label
+    Friend WithEvents UnitPrice7 As System.Windows.Forms.TextBox
+    Friend WithEvents HaveCount7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Name6 As System.Windows.Forms.Label
+    Friend WithEvents Name5 As System.Windows.Forms.Label
+    Friend WithEvents UnitPrice5 As System.Windows.Forms.TextBox
+    Friend WithEvents UnitPrice4 As System.Windows.Forms.TextBox
+    Friend WithEvents UnitPrice3 As System.Windows.Forms.TextBox
+    Friend WithEvents UnitPrice2 As System.Windows.Forms.TextBox
+    Friend WithEvents UnitPrice1 As System.Windows.Forms.TextBox
+    Friend WithEvents HaveCount5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents HaveCount4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Name4 As System.Windows.Forms.Label
+    Friend WithEvents HaveCount3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Name3 As System.Windows.Forms.Label
+    Friend WithEvents HaveCount2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Name2 As System.Windows.Forms.Label
+    Friend WithEvents HaveCount1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NeedCount1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタは使用しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.Name1 = New System.Windows.Forms.Label
+        Me.UnitPrice6 = New System.Windows.Forms.TextBox
+        Me.HaveCount6 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount6 = New System.Windows.Forms.NumericUpDown
+        Me.Name7 = New System.Windows.Forms.Label
+        Me.UnitPrice7 = New System.Windows.Forms.TextBox
+        Me.HaveCount7 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount7 = New System.Windows.Forms.NumericUpDown
+        Me.Name6 = New System.Windows.Forms.Label
+        Me.Name5 = New System.Windows.Forms.Label
+        Me.UnitPrice5 = New System.Windows.Forms.TextBox
+        Me.UnitPrice4 = New System.Windows.Forms.TextBox
+        Me.UnitPrice3 = New System.Windows.Forms.TextBox
+        Me.UnitPrice2 = New System.Windows.Forms.TextBox
+        Me.UnitPrice1 = New System.Windows.Forms.TextBox
+        Me.HaveCount5 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount5 = New System.Windows.Forms.NumericUpDown
+        Me.HaveCount4 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount4 = New System.Windows.Forms.NumericUpDown
+        Me.Name4 = New System.Windows.Forms.Label
+        Me.HaveCount3 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount3 = New System.Windows.Forms.NumericUpDown
+        Me.Name3 = New System.Windows.Forms.Label
+        Me.HaveCount2 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount2 = New System.Windows.Forms.NumericUpDown
+        Me.Name2 = New System.Windows.Forms.Label
+        Me.HaveCount1 = New System.Windows.Forms.NumericUpDown
+        Me.NeedCount1 = New System.Windows.Forms.NumericUpDown
+        Me.Label1 = New System.Windows.Forms.Label
+        CType(Me.HaveCount6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HaveCount7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HaveCount5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HaveCount4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HaveCount3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HaveCount2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HaveCount1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NeedCount1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Name1
+        '
+        Me.Name1.Location = New System.Drawing.Point(8, 24)
+        Me.Name1.Name = "Name1"
+        Me.Name1.Size = New System.Drawing.Size(48, 16)
+        Me.Name1.TabIndex = 170
+        Me.Name1.Text = "強化糸"
+        '
+        'UnitPrice6
+        '
+        Me.UnitPrice6.Location = New System.Drawing.Point(240, 144)
+        Me.UnitPrice6.Name = "UnitPrice6"
+        Me.UnitPrice6.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice6.TabIndex = 169
+        Me.UnitPrice6.Tag = "6"
+        Me.UnitPrice6.Text = "0"
+        Me.UnitPrice6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'HaveCount6
+        '
+        Me.HaveCount6.Location = New System.Drawing.Point(184, 144)
+        Me.HaveCount6.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount6.Name = "HaveCount6"
+        Me.HaveCount6.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount6.TabIndex = 168
+        Me.HaveCount6.Tag = "6"
+        Me.HaveCount6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount6
+        '
+        Me.NeedCount6.Location = New System.Drawing.Point(128, 144)
+        Me.NeedCount6.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount6.Name = "NeedCount6"
+        Me.NeedCount6.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount6.TabIndex = 167
+        Me.NeedCount6.Tag = "6"
+        Me.NeedCount6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Name7
+        '
+        Me.Name7.Location = New System.Drawing.Point(8, 168)
+        Me.Name7.Name = "Name7"
+        Me.Name7.Size = New System.Drawing.Size(80, 16)
+        Me.Name7.TabIndex = 166
+        Me.Name7.Text = "純白の研磨剤"
+        '
+        'UnitPrice7
+        '
+        Me.UnitPrice7.Location = New System.Drawing.Point(240, 168)
+        Me.UnitPrice7.Name = "UnitPrice7"
+        Me.UnitPrice7.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice7.TabIndex = 165
+        Me.UnitPrice7.Tag = "7"
+        Me.UnitPrice7.Text = "0"
+        Me.UnitPrice7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'HaveCount7
+        '
+        Me.HaveCount7.Location = New System.Drawing.Point(184, 168)
+        Me.HaveCount7.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount7.Name = "HaveCount7"
+        Me.HaveCount7.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount7.TabIndex = 164
+        Me.HaveCount7.Tag = "7"
+        Me.HaveCount7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount7
+        '
+        Me.NeedCount7.Location = New System.Drawing.Point(128, 168)
+        Me.NeedCount7.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount7.Name = "NeedCount7"
+        Me.NeedCount7.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount7.TabIndex = 163
+        Me.NeedCount7.Tag = "7"
+        Me.NeedCount7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Name6
+        '
+        Me.Name6.Location = New System.Drawing.Point(8, 144)
+        Me.Name6.Name = "Name6"
+        Me.Name6.Size = New System.Drawing.Size(64, 16)
+        Me.Name6.TabIndex = 161
+        Me.Name6.Text = "鋼鉄の鋳型"
+        '
+        'Name5
+        '
+        Me.Name5.Location = New System.Drawing.Point(8, 120)
+        Me.Name5.Name = "Name5"
+        Me.Name5.Size = New System.Drawing.Size(64, 16)
+        Me.Name5.TabIndex = 160
+        Me.Name5.Text = "銀製の鋳型"
+        '
+        'UnitPrice5
+        '
+        Me.UnitPrice5.Location = New System.Drawing.Point(240, 120)
+        Me.UnitPrice5.Name = "UnitPrice5"
+        Me.UnitPrice5.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice5.TabIndex = 159
+        Me.UnitPrice5.Tag = "5"
+        Me.UnitPrice5.Text = "0"
+        Me.UnitPrice5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'UnitPrice4
+        '
+        Me.UnitPrice4.Location = New System.Drawing.Point(240, 96)
+        Me.UnitPrice4.Name = "UnitPrice4"
+        Me.UnitPrice4.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice4.TabIndex = 156
+        Me.UnitPrice4.Tag = "4"
+        Me.UnitPrice4.Text = "0"
+        Me.UnitPrice4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'UnitPrice3
+        '
+        Me.UnitPrice3.Location = New System.Drawing.Point(240, 72)
+        Me.UnitPrice3.Name = "UnitPrice3"
+        Me.UnitPrice3.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice3.TabIndex = 152
+        Me.UnitPrice3.Tag = "3"
+        Me.UnitPrice3.Text = "0"
+        Me.UnitPrice3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'UnitPrice2
+        '
+        Me.UnitPrice2.Location = New System.Drawing.Point(240, 48)
+        Me.UnitPrice2.Name = "UnitPrice2"
+        Me.UnitPrice2.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice2.TabIndex = 148
+        Me.UnitPrice2.Tag = "2"
+        Me.UnitPrice2.Text = "0"
+        Me.UnitPrice2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'UnitPrice1
+        '
+        Me.UnitPrice1.Location = New System.Drawing.Point(240, 24)
+        Me.UnitPrice1.Name = "UnitPrice1"
+        Me.UnitPrice1.Size = New System.Drawing.Size(48, 19)
+        Me.UnitPrice1.TabIndex = 144
+        Me.UnitPrice1.Tag = "1"
+        Me.UnitPrice1.Text = "0"
+        Me.UnitPrice1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'HaveCount5
+        '
+        Me.HaveCount5.Location = New System.Drawing.Point(184, 120)
+        Me.HaveCount5.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount5.Name = "HaveCount5"
+        Me.HaveCount5.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount5.TabIndex = 158
+        Me.HaveCount5.Tag = "5"
+        Me.HaveCount5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount5
+        '
+        Me.NeedCount5.Location = New System.Drawing.Point(128, 120)
+        Me.NeedCount5.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount5.Name = "NeedCount5"
+        Me.NeedCount5.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount5.TabIndex = 157
+        Me.NeedCount5.Tag = "5"
+        Me.NeedCount5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'HaveCount4
+        '
+        Me.HaveCount4.Location = New System.Drawing.Point(184, 96)
+        Me.HaveCount4.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount4.Name = "HaveCount4"
+        Me.HaveCount4.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount4.TabIndex = 155
+        Me.HaveCount4.Tag = "4"
+        Me.HaveCount4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount4
+        '
+        Me.NeedCount4.Location = New System.Drawing.Point(128, 96)
+        Me.NeedCount4.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount4.Name = "NeedCount4"
+        Me.NeedCount4.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount4.TabIndex = 154
+        Me.NeedCount4.Tag = "4"
+        Me.NeedCount4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Name4
+        '
+        Me.Name4.Location = New System.Drawing.Point(8, 96)
+        Me.Name4.Name = "Name4"
+        Me.Name4.Size = New System.Drawing.Size(104, 16)
+        Me.Name4.TabIndex = 153
+        Me.Name4.Text = "コンポジットストラップ"
+        '
+        'HaveCount3
+        '
+        Me.HaveCount3.Location = New System.Drawing.Point(184, 72)
+        Me.HaveCount3.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount3.Name = "HaveCount3"
+        Me.HaveCount3.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount3.TabIndex = 151
+        Me.HaveCount3.Tag = "3"
+        Me.HaveCount3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount3
+        '
+        Me.NeedCount3.Location = New System.Drawing.Point(128, 72)
+        Me.NeedCount3.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount3.Name = "NeedCount3"
+        Me.NeedCount3.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount3.TabIndex = 150
+        Me.NeedCount3.Tag = "3"
+        Me.NeedCount3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Name3
+        '
+        Me.Name3.Location = New System.Drawing.Point(8, 72)
+        Me.Name3.Name = "Name3"
+        Me.Name3.Size = New System.Drawing.Size(72, 16)
+        Me.Name3.TabIndex = 149
+        Me.Name3.Text = "合成コークス"
+        '
+        'HaveCount2
+        '
+        Me.HaveCount2.Location = New System.Drawing.Point(184, 48)
+        Me.HaveCount2.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount2.Name = "HaveCount2"
+        Me.HaveCount2.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount2.TabIndex = 147
+        Me.HaveCount2.Tag = "2"
+        Me.HaveCount2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount2
+        '
+        Me.NeedCount2.Location = New System.Drawing.Point(128, 48)
+        Me.NeedCount2.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount2.Name = "NeedCount2"
+        Me.NeedCount2.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount2.TabIndex = 146
+        Me.NeedCount2.Tag = "2"
+        Me.NeedCount2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Name2
+        '
+        Me.Name2.Location = New System.Drawing.Point(8, 48)
+        Me.Name2.Name = "Name2"
+        Me.Name2.Size = New System.Drawing.Size(80, 16)
+        Me.Name2.TabIndex = 145
+        Me.Name2.Text = "高級スウェード"
+        '
+        'HaveCount1
+        '
+        Me.HaveCount1.Location = New System.Drawing.Point(184, 24)
+        Me.HaveCount1.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.HaveCount1.Name = "HaveCount1"
+        Me.HaveCount1.Size = New System.Drawing.Size(56, 19)
+        Me.HaveCount1.TabIndex = 143
+        Me.HaveCount1.Tag = "1"
+        Me.HaveCount1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'NeedCount1
+        '
+        Me.NeedCount1.Location = New System.Drawing.Point(128, 24)
+        Me.NeedCount1.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
+        Me.NeedCount1.Name = "NeedCount1"
+        Me.NeedCount1.Size = New System.Drawing.Size(56, 19)
+        Me.NeedCount1.TabIndex = 142
+        Me.NeedCount1.Tag = "1"
+        Me.NeedCount1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(8, 8)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(272, 16)
+        Me.Label1.TabIndex = 162
+        Me.Label1.Text = "素材名　　　　　　　　　　必要数 　　所持数 　　単価"
+        '
+        'Lv2Material
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
+        Me.ClientSize = New System.Drawing.Size(298, 200)
+        Me.Controls.Add(Me.Name1)
+        Me.Controls.Add(Me.UnitPrice6)
+        Me.Controls.Add(Me.HaveCount6)
+        Me.Controls.Add(Me.NeedCount6)
+        Me.Controls.Add(Me.Name7)
+        Me.Controls.Add(Me.UnitPrice7)
+        Me.Controls.Add(Me.HaveCount7)
+        Me.Controls.Add(Me.NeedCount7)
+        Me.Controls.Add(Me.Name6)
+        Me.Controls.Add(Me.Name5)
+        Me.Controls.Add(Me.UnitPrice5)
+        Me.Controls.Add(Me.UnitPrice4)
+        Me.Controls.Add(Me.UnitPrice3)
+        Me.Controls.Add(Me.UnitPrice2)
+        Me.Controls.Add(Me.UnitPrice1)
+        Me.Controls.Add(Me.HaveCount5)
+        Me.Controls.Add(Me.NeedCount5)
+        Me.Controls.Add(Me.HaveCount4)
+        Me.Controls.Add(Me.NeedCount4)
+        Me.Controls.Add(Me.Name4)
+        Me.Controls.Add(Me.HaveCount3)
+        Me.Controls.Add(Me.NeedCount3)
+        Me.Controls.Add(Me.Name3)
+        Me.Controls.Add(Me.HaveCount2)
+        Me.Controls.Add(Me.NeedCount2)
+        Me.Controls.Add(Me.Name2)
+        Me.Controls.Add(Me.HaveCount1)
+        Me.Controls.Add(Me.NeedCount1)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Lv2Material"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "Lv2材料"
+        CType(Me.HaveCount6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HaveCount7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HaveCount5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HaveCount4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HaveCount3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HaveCount2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HaveCount1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NeedCount1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,15 @@
+<Serializable()> _
+Public Class UserData
+    Public Property NeedCount As String
+    Public Property HaveCount As String
+    Public Sub New()
+        ' VB upper bound 61 means 62 entries, one per item.
+        Dim str(61) As String 'NewCountList
+
+        For n As Integer = 0 To 61
+            str(n) = "0"
+        Next
+        Me._NeedCount = String.Join(",", str)
+        Me._HaveCount = String.Join(",", str)
+    End Sub
+End Class
