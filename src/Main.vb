@@ -463,10 +463,11 @@ Public Class Main
         ' A priced item is treated as bought. Its cost goes into lngNeedSumPrice, and noneedFlag
         ' is passed down as addedFlag, so nothing below it adds a price again. An unpriced item
         ' passes False, which lets the next priced level in that branch count instead.
+        ' A need marked -1 (covered by stock) adds nothing.
         If addedFlag = True Then
             noneedFlag = True
         ElseIf lngUnitPrice(id) > 0 Then
-            lngNeedSumPrice += lngUnitPrice(id) * lngNeedCopy(id)
+            lngNeedSumPrice += lngUnitPrice(id) * Math.Max(lngNeedCopy(id), 0)
             noneedFlag = True
         End If
 
