@@ -61,7 +61,8 @@ Public MustInherit Class MainTestBase
     ''' <summary>Types path as the file name in a file dialog and clicks its Save or Open button.</summary>
     Protected Shared Function ChooseFile(ByVal path As String) As Action(Of Form)
         Return Sub(dialog)
-                   Descendants(dialog).OfType(Of ComboBox)().First().Text = path
+                   Descendants(dialog).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso
+                                                                              c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                    Descendants(dialog).OfType(Of Button)().First(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", ""))).PerformClick()
                End Sub
     End Function
