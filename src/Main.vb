@@ -994,6 +994,7 @@ Public Class Main
 
         userdata = CType(sf.Deserialize(st), UserData)
         st.Close()
+        sFilename = od.FileName
 
         Dim need As String
         need = userdata.NeedCount

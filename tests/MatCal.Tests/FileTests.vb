@@ -45,6 +45,27 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub OverwriteSaveAfterOpenWritesTheOpenedFileWithoutAsking()
+        Dim file As String = Path.Combine(Folder, "opened.mcl")
+        Lv1MaterialWindow.NeedCount1.Value = 2
+        Dim asked As Form = Answering(ChooseFile(file), Sub() ClickToolBar(2))
+        Assert.NotNull(asked)
+        Answering(Press("OK"), Sub() ClickToolBar(0))
+        Answering(ChooseFile(file), Sub() ClickToolBar(1))
+        Assert.Equal(2D, Lv1MaterialWindow.NeedCount1.Value)
+
+        Lv1MaterialWindow.NeedCount1.Value = 5
+        Assert.Null(Answering(Press("Cancel"), Sub() ClickToolBar(2)))
+
+        Answering(Press("OK"), Sub() ClickToolBar(0))
+        Answering(ChooseFile(file), Sub() ClickToolBar(1))
+        Assert.Equal(5D, Lv1MaterialWindow.NeedCount1.Value)
+
+        Answering(Press("OK"), Sub() ClickToolBar(0))
+        Assert.NotNull(Answering(Press("Cancel"), Sub() ClickToolBar(2)))
+    End Sub
+
+    <Fact>
     Public Sub TextOutputWritesBothTreesAndListsInShiftJis()
         Dim file As String = Path.Combine(Folder, "result.txt")
         Lv2MaterialWindow.NeedCount1.Value = 20
