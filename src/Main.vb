@@ -1427,6 +1427,10 @@ Public Class Main
         outputResult()
     End Sub
 
+    Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
+        MsgBox(Me.Text & " Version " & GetType(Main).Assembly.GetName().Version.ToString(), MsgBoxStyle.OKOnly, "バージョン情報")
+    End Sub
+
     ''' <summary>
     ''' The report reads the trees and list boxes, so it shows the result of the last Calculate, not
     ''' the current entries.
