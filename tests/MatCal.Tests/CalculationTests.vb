@@ -70,9 +70,7 @@ Public Class CalculationTests
     <InlineData(6, 4)>
     <InlineData(7, 12)>
     Public Sub AnEmptiedOrNonNumericPriceGetsItsStoredPriceBack(ByVal window As Integer, ByVal row As Integer)
-        Dim windows As Form() = {Nothing, BaseMaterialWindow, Lv1MaterialWindow, Lv2MaterialWindow, Lv4MaterialWindow,
-                                 Lv6MaterialWindow, SmithMaterialWindow, OtherMaterialWindow}
-        Dim price As Control = FindControl(windows(window), "UnitPrice" & row)
+        Dim price As Control = FindControl(MaterialWindows()(window - 1), "UnitPrice" & row)
         price.Text = "37"
 
         price.Text = ""

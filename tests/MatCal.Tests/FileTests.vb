@@ -2,9 +2,7 @@ Public Class FileTests
     Inherits MainTestBase
 
     Private Function CountBoxes() As NumericUpDown()
-        Dim windows As Form() = {BaseMaterialWindow, Lv1MaterialWindow, Lv2MaterialWindow, Lv4MaterialWindow,
-                                 Lv6MaterialWindow, SmithMaterialWindow, OtherMaterialWindow}
-        Return windows.SelectMany(Function(w) w.Controls.OfType(Of NumericUpDown)()).ToArray()
+        Return MaterialWindows().SelectMany(Function(w) w.Controls.OfType(Of NumericUpDown)()).ToArray()
     End Function
 
     <Fact>

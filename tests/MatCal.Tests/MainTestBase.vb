@@ -71,6 +71,12 @@ Public MustInherit Class MainTestBase
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
 
+    ''' <summary>The seven material windows, by their window numbers 1 to 7.</summary>
+    Protected Shared Function MaterialWindows() As Form()
+        Return {BaseMaterialWindow, Lv1MaterialWindow, Lv2MaterialWindow, Lv4MaterialWindow,
+                Lv6MaterialWindow, SmithMaterialWindow, OtherMaterialWindow}
+    End Function
+
     Protected Shared Function Items(ByVal list As ListBox) As String()
         Return list.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
     End Function

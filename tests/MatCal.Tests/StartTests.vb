@@ -3,8 +3,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartCreatesTheSevenMaterialWindowsHidden()
-        Dim windows As Form() = {BaseMaterialWindow, Lv1MaterialWindow, Lv2MaterialWindow, Lv4MaterialWindow,
-                                 Lv6MaterialWindow, SmithMaterialWindow, OtherMaterialWindow}
+        Dim windows As Form() = MaterialWindows()
         Assert.Same(Main, MainWindow)
         For Each w As Form In windows
             Assert.NotNull(w)

@@ -10,8 +10,7 @@ Public Class WindowTests
     <InlineData(6)>
     <InlineData(7)>
     Public Sub MenuToolbarAndCloseBoxShowAndHideAMaterialWindow(ByVal number As Integer)
-        Dim window As Form = {Nothing, BaseMaterialWindow, Lv1MaterialWindow, Lv2MaterialWindow, Lv4MaterialWindow,
-                              Lv6MaterialWindow, SmithMaterialWindow, OtherMaterialWindow}(number)
+        Dim window As Form = MaterialWindows()(number - 1)
         Dim menuItem As MenuItem = Main.MenuItem9.MenuItems(number - 1)
         Dim button As ToolBarButton = Main.ToolBar1.Buttons(number + 6)
         Dim agree As Action(Of Boolean) =
@@ -36,8 +35,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub TopMostTogglesAllEightWindows()
-        Dim windows As Form() = {Main, BaseMaterialWindow, Lv1MaterialWindow, Lv2MaterialWindow, Lv4MaterialWindow,
-                                 Lv6MaterialWindow, SmithMaterialWindow, OtherMaterialWindow}
+        Dim windows As Form() = MaterialWindows().Concat({Main}).ToArray()
         ClickToolBar(5)
         Assert.All(windows, Sub(w) Assert.True(w.TopMost))
         Assert.True(Main.MenuItem18.Checked)
