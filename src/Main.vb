@@ -739,8 +739,11 @@ Public Class Main
         ' Without this binder, BinaryFormatter would resolve any type named in the file.
         sf.Binder = New LocalTypeBinder()
         Dim st As New System.IO.FileStream(filename, System.IO.FileMode.Open)
-        config = CType(sf.Deserialize(st), Settings)
-        st.Close()
+        Try
+            config = CType(sf.Deserialize(st), Settings)
+        Finally
+            st.Close()
+        End Try
 
         Dim up As String
         up = config.UnitPrice
@@ -992,8 +995,11 @@ Public Class Main
         sf.Binder = New LocalTypeBinder()
         Dim st As New System.IO.FileStream(od.FileName, System.IO.FileMode.Open)
 
-        userdata = CType(sf.Deserialize(st), UserData)
-        st.Close()
+        Try
+            userdata = CType(sf.Deserialize(st), UserData)
+        Finally
+            st.Close()
+        End Try
         sFilename = od.FileName
 
         Dim need As String
@@ -1165,8 +1171,8 @@ Public Class Main
     ''' </summary>
     Private Sub saveFile(ByVal openDialog As Boolean)
         ' In Visual Basic a Nothing string compares equal to "", so a file that was never named
-        ' also opens the dialog. If the dialog is cancelled, sFilename stays empty and nothing is
-        ' written.
+        ' also opens the dialog. If the dialog is cancelled, nothing is written and sFilename keeps
+        ' its name.
         If openDialog = True Or sFilename = "" Then
             Dim sd As New SaveFileDialog()
 
@@ -1184,6 +1190,8 @@ Public Class Main
             sd.CheckPathExists = True
             If sd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 sFilename = sd.FileName
+            Else
+                Exit Sub
             End If
         End If
 

@@ -95,12 +95,9 @@ Public Class FileTests
         IO.File.Copy(file, "price.config")
         Assert.Throws(Of Runtime.Serialization.SerializationException)(Function() New Main())
         ' The Main that failed to start is left as the program's MainWindow; its finalizer would
-        ' save price.config wherever the current folder is by then. The stream loadSetting left
-        ' open on price.config is closed by its own finalizer.
+        ' save price.config wherever the current folder is by then.
         GC.SuppressFinalize(MainWindow)
         MainWindow = Main
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
     End Sub
 
     <Serializable>
