@@ -72,8 +72,7 @@ Module Module1
         strMaterialName(9) = "鉄鉱石"
         strMaterialName(10) = "動物の皮"
         strMaterialName(11) = "動物の骨"
-        ' OTHERCOUNT is used here as index 12, so changing that constant moves this name.
-        strMaterialName(OTHERCOUNT) = "ピューリファイストーン"
+        strMaterialName(12) = "ピューリファイストーン"
         strMaterialName(13) = "幹"
         strMaterialName(14) = "ミスリル原石"
         strMaterialName(15) = "エンリア"
@@ -81,8 +80,7 @@ Module Module1
         strMaterialName(17) = "ソンズ"
         strMaterialName(18) = "型の強化剤"
         strMaterialName(19) = "型の潤滑剤"
-        ' BASECOUNT is used here as index 20, so changing it moves this name.
-        strMaterialName(BASECOUNT) = "型の接着剤"
+        strMaterialName(20) = "型の接着剤"
         strMaterialName(21) = "レザー"
         strMaterialName(22) = "ハードストラップ"
         strMaterialName(23) = "ラフボーンパウダー"
