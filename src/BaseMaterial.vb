@@ -96,7 +96,7 @@ Partial Public Class BaseMaterial
        UnitPrice15.TextChanged, UnitPrice16.TextChanged, UnitPrice17.TextChanged, UnitPrice18.TextChanged, UnitPrice19.TextChanged, UnitPrice20.TextChanged
 
         Dim i As Integer
-        For i = 1 To 20
+        For i = 1 To BASECOUNT
             checkUnitPriceValue(i)
         Next
         ' Runs after the checks so the values read are the restored ones.

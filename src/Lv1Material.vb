@@ -41,7 +41,7 @@ Public Class Lv1Material
         Dim i As Integer
 
         '--- 数値でなければ自動的に値を補完 ---
-        For i = 1 To 5
+        For i = 1 To LV1COUNT
             ' Setting a default raises TextChanged again, so this handler re-enters before
             ' recalculating.
             checkUnitPriceValue(i)

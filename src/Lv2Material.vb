@@ -45,7 +45,7 @@ Public Class Lv2Material
     Private Sub UnitPrice_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitPrice7.TextChanged, UnitPrice6.TextChanged, UnitPrice5.TextChanged, UnitPrice4.TextChanged, UnitPrice3.TextChanged, UnitPrice2.TextChanged, UnitPrice1.TextChanged
 
         Dim i As Integer
-        For i = 1 To 7
+        For i = 1 To LV2COUNT
             checkUnitPriceValue(i)
         Next i
 

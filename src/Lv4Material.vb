@@ -59,7 +59,7 @@ Public Class Lv4Material
 
         ' All nine boxes are rechecked, not only the sender. Writing a fallback into Text raises
         ' TextChanged again, so this handler runs again before the recalculation below.
-        For i As Integer = 1 To 9
+        For i As Integer = 1 To LV4COUNT
             checkUnitPriceValue(i)
         Next
 

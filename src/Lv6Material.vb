@@ -39,7 +39,7 @@ Public Class Lv6Material
 
         ' All four boxes are checked, not only the sender; a reset assigns Text, which raises this
         ' handler again.
-        For i = 1 To 4
+        For i = 1 To LV6COUNT
             checkUnitPriceValue(i)
         Next
 

@@ -26,7 +26,7 @@ Public Class Main
         OtherMaterialWindow = New OtherMaterial()
 
         Dim i As Integer
-        For i = 0 To 61
+        For i = 0 To ALLCOUNT
             lngNeedCount(i) = 0
             lngHaveCount(i) = 0
             lngUnitPrice(i) = 0
@@ -191,7 +191,7 @@ Public Class Main
         Dim offset_tmp As Integer = 0
         If BaseMaterialWindow Is Nothing = False Then
             With BaseMaterialWindow
-                For i As Integer = 1 To 20
+                For i As Integer = 1 To BASECOUNT
                     Dim ci1 As Control = FindControl(BaseMaterialWindow, "NeedCount" & i + offset_tmp)
                     ' Non-numeric text is replaced with "0" in the box itself, so the assignment
                     ' to the Long array that follows can convert it.
@@ -216,7 +216,7 @@ Public Class Main
         offset_tmp = 20
         If Lv1MaterialWindow Is Nothing = False Then
             With Lv1MaterialWindow
-                For i As Integer = 1 To 5
+                For i As Integer = 1 To LV1COUNT
                     Dim ci1 As Control = FindControl(Lv1MaterialWindow, "NeedCount" & i)
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
@@ -238,7 +238,7 @@ Public Class Main
         offset_tmp = 25
         If Lv2MaterialWindow Is Nothing = False Then
             With Lv2MaterialWindow
-                For i As Integer = 1 To 7
+                For i As Integer = 1 To LV2COUNT
                     Dim ci1 As Control = FindControl(Lv2MaterialWindow, "NeedCount" & i)
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
@@ -260,7 +260,7 @@ Public Class Main
         offset_tmp = 32
         If Lv4MaterialWindow Is Nothing = False Then
             With Lv4MaterialWindow
-                For i As Integer = 1 To 9
+                For i As Integer = 1 To LV4COUNT
                     Dim ci1 As Control = FindControl(Lv4MaterialWindow, "NeedCount" & i)
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
@@ -282,7 +282,7 @@ Public Class Main
         offset_tmp = 41
         If Lv6MaterialWindow Is Nothing = False Then
             With Lv6MaterialWindow
-                For i As Integer = 1 To 4
+                For i As Integer = 1 To LV6COUNT
                     Dim ci1 As Control = FindControl(Lv6MaterialWindow, "NeedCount" & i)
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
@@ -304,7 +304,7 @@ Public Class Main
         offset_tmp = 45
         If SmithMaterialWindow Is Nothing = False Then
             With SmithMaterialWindow
-                For i As Integer = 1 To 4
+                For i As Integer = 1 To SMITHCOUNT
                     Dim ci1 As Control = FindControl(SmithMaterialWindow, "NeedCount" & i)
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
@@ -326,7 +326,7 @@ Public Class Main
         offset_tmp = 49
         If OtherMaterialWindow Is Nothing = False Then
             With OtherMaterialWindow
-                For i As Integer = 1 To 12
+                For i As Integer = 1 To OTHERCOUNT
                     Dim ci1 As Control = FindControl(OtherMaterialWindow, "NeedCount" & i)
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
@@ -357,7 +357,7 @@ Public Class Main
         lngNeedSumPrice = 0
 
         Dim i As Integer
-        For i = 1 To 20
+        For i = 1 To BASECOUNT
             lngNeedBaseMaterial(i) = 0
         Next
 
@@ -372,14 +372,14 @@ Public Class Main
 
         ' Ids 50 to 61 have no recipe in Disassemble. They are listed and priced directly, as need
         ' times unit price.
-        For i = 50 To 61
+        For i = 50 To ALLCOUNT
             If lngNeedCount(i) > 0 Then
                 ListBox1.Items.Add(strMaterialName(i) & " : " & lngNeedCount(i).ToString)
                 lngNeedSumPrice += lngNeedCount(i) * lngUnitPrice(i)
             End If
         Next
 
-        For i = 1 To 20
+        For i = 1 To BASECOUNT
             If lngNeedBaseMaterial(i) > 0 Then
                 ListBox1.Items.Add(strMaterialName(i) & " : " & lngNeedBaseMaterial(i).ToString)
             End If
@@ -395,13 +395,13 @@ Public Class Main
         ' remaining cost would include the full cost.
         lngNeedSumPrice = 0
 
-        For i = 1 To 20
+        For i = 1 To BASECOUNT
             lngNeedBaseMaterial(i) = 0
         Next
 
         ' The remaining pass consumes lngHaveCopy, so it is refilled from the entered stock before
         ' that pass. The first pass leaves it untouched.
-        For i = 1 To 61
+        For i = 1 To ALLCOUNT
             lngHaveCopy(i) = lngHaveCount(i)
         Next
 
@@ -414,14 +414,14 @@ Public Class Main
 
         ' Here stock is subtracted directly. An item whose stock is at or above its need is left
         ' out of the list.
-        For i = 50 To 61
+        For i = 50 To ALLCOUNT
             If lngNeedCount(i) - lngHaveCount(i) > 0 Then
                 ListBox2.Items.Add(strMaterialName(i) & " : " & (lngNeedCount(i) - lngHaveCount(i)).ToString)
                 lngNeedSumPrice += (lngNeedCount(i) - lngHaveCount(i)) * lngUnitPrice(i)
             End If
         Next
 
-        For i = 1 To 20
+        For i = 1 To BASECOUNT
             If lngNeedBaseMaterial(i) > 0 Then
                 ListBox2.Items.Add(strMaterialName(i) & " : " & lngNeedBaseMaterial(i).ToString)
             End If
@@ -748,7 +748,7 @@ Public Class Main
         Dim up As String
         up = config.UnitPrice
 
-        Dim tmp() As String = New String(61) {}
+        Dim tmp() As String = New String(ALLCOUNT) {}
         ' Split sizes the array from the saved string and replaces the one allocated above. A
         ' string with fewer than 62 fields makes the reads below throw IndexOutOfRangeException.
         tmp = up.Split(",")
@@ -887,9 +887,9 @@ Public Class Main
     Public Sub saveSetting()
         Dim filename As String = "price.config"
 
-        Dim up(61) As String
+        Dim up(ALLCOUNT) As String
 
-        For i As Integer = 1 To 61
+        For i As Integer = 1 To ALLCOUNT
             up(i) = lngUnitPrice(i).ToString
         Next
         ' up(0) is left Nothing, which String.Join writes as an empty field. The string therefore
@@ -1008,8 +1008,8 @@ Public Class Main
         Dim have As String
         have = userdata.HaveCount
 
-        Dim tmpNeed(61) As String
-        Dim tmpHave(61) As String
+        Dim tmpNeed(ALLCOUNT) As String
+        Dim tmpHave(ALLCOUNT) As String
         ' Split replaces the arrays allocated above. A file with fewer than 62 fields makes the
         ' reads below throw IndexOutOfRangeException.
         tmpNeed = need.Split(",")
@@ -1202,9 +1202,9 @@ Public Class Main
             ' The counts come from lngNeedCount and lngHaveCount, so only values read by the last
             ' setInputValues are saved. Index 0 is left Nothing and written as an empty first
             ' field, which matches the indices openFile reads.
-            Dim tmpNeed(61) As String
-            Dim tmpHave(61) As String
-            For i = 1 To 61
+            Dim tmpNeed(ALLCOUNT) As String
+            Dim tmpHave(ALLCOUNT) As String
+            For i = 1 To ALLCOUNT
                 tmpNeed(i) = lngNeedCount(i).ToString
                 tmpHave(i) = lngHaveCount(i).ToString
             Next

@@ -81,7 +81,7 @@ Public Class OtherMaterial
         Dim i As Integer
         ' All twelve rows are checked, not only the sender. This runs before setInputValues so the
         ' main window reads the restored prices.
-        For i = 1 To 12
+        For i = 1 To OTHERCOUNT
             checkUnitPriceValue(i)
         Next i
 

@@ -95,9 +95,9 @@
     End Property
     Public Sub New()
         Dim i As Integer
-        ' A VB array bound is the upper index, so (61) gives 62 elements, indices 0 to 61.
-        Dim temp_UnitPrice(61) As String
-        For i = 0 To 61
+        ' A VB array bound is the upper index, so (ALLCOUNT) gives 62 elements, indices 0 to 61.
+        Dim temp_UnitPrice(ALLCOUNT) As String
+        For i = 0 To ALLCOUNT
             temp_UnitPrice(i) = "0"
         Next
         ' Prices are kept as one comma-separated string of 62 entries, "0,0,...,0", so readers

@@ -56,7 +56,7 @@ Public Class SmithMaterial
 
         ' All four boxes are checked, not only the sender. Resetting a box raises TextChanged
         ' again, so this handler re-enters.
-        For id = 1 To 4
+        For id = 1 To SMITHCOUNT
             Call checkUnitPriceValue(id)
         Next
 

@@ -3,10 +3,10 @@ Public Class UserData
     Public Property NeedCount As String
     Public Property HaveCount As String
     Public Sub New()
-        ' VB upper bound 61 means 62 entries, one per item.
-        Dim str(61) As String 'NewCountList
+        ' VB upper bound ALLCOUNT (61) means 62 entries, one per item.
+        Dim str(ALLCOUNT) As String 'NewCountList
 
-        For n As Integer = 0 To 61
+        For n As Integer = 0 To ALLCOUNT
             str(n) = "0"
         Next
         Me._NeedCount = String.Join(",", str)
