@@ -16,50 +16,49 @@ Partial Public Class BaseMaterial
     ''' numeric; any other id does nothing.
     ''' </summary>
     Private Sub checkUnitPriceValue(ByVal id As Integer)
-        Dim i As Integer = 0
         Select Case id
             Case 1
                 ' Empty text is not numeric, so clearing a box also restores it. Writing Text
                 ' raises TextChanged again and re-enters UnitPrice_ValueChanged.
-                If Not IsNumeric(UnitPrice1.Text) Then UnitPrice1.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice1.Text) Then UnitPrice1.Text = lngUnitPrice(id)
             Case 2
-                If Not IsNumeric(UnitPrice2.Text) Then UnitPrice2.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice2.Text) Then UnitPrice2.Text = lngUnitPrice(id)
             Case 3
-                If Not IsNumeric(UnitPrice3.Text) Then UnitPrice3.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice3.Text) Then UnitPrice3.Text = lngUnitPrice(id)
             Case 4
-                If Not IsNumeric(UnitPrice4.Text) Then UnitPrice4.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice4.Text) Then UnitPrice4.Text = lngUnitPrice(id)
             Case 5
-                If Not IsNumeric(UnitPrice5.Text) Then UnitPrice5.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice5.Text) Then UnitPrice5.Text = lngUnitPrice(id)
             Case 6
-                If Not IsNumeric(UnitPrice6.Text) Then UnitPrice6.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice6.Text) Then UnitPrice6.Text = lngUnitPrice(id)
             Case 7
-                If Not IsNumeric(UnitPrice7.Text) Then UnitPrice7.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice7.Text) Then UnitPrice7.Text = lngUnitPrice(id)
             Case 8
-                If Not IsNumeric(UnitPrice8.Text) Then UnitPrice8.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice8.Text) Then UnitPrice8.Text = lngUnitPrice(id)
             Case 9
-                If Not IsNumeric(UnitPrice9.Text) Then UnitPrice9.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice9.Text) Then UnitPrice9.Text = lngUnitPrice(id)
             Case 10
-                If Not IsNumeric(UnitPrice10.Text) Then UnitPrice10.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice10.Text) Then UnitPrice10.Text = lngUnitPrice(id)
             Case 11
-                If Not IsNumeric(UnitPrice11.Text) Then UnitPrice11.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice11.Text) Then UnitPrice11.Text = lngUnitPrice(id)
             Case 12
-                If Not IsNumeric(UnitPrice12.Text) Then UnitPrice12.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice12.Text) Then UnitPrice12.Text = lngUnitPrice(id)
             Case 13
-                If Not IsNumeric(UnitPrice13.Text) Then UnitPrice13.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice13.Text) Then UnitPrice13.Text = lngUnitPrice(id)
             Case 14
-                If Not IsNumeric(UnitPrice14.Text) Then UnitPrice14.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice14.Text) Then UnitPrice14.Text = lngUnitPrice(id)
             Case 15
-                If Not IsNumeric(UnitPrice15.Text) Then UnitPrice15.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice15.Text) Then UnitPrice15.Text = lngUnitPrice(id)
             Case 16
-                If Not IsNumeric(UnitPrice16.Text) Then UnitPrice16.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice16.Text) Then UnitPrice16.Text = lngUnitPrice(id)
             Case 17
-                If Not IsNumeric(UnitPrice17.Text) Then UnitPrice17.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice17.Text) Then UnitPrice17.Text = lngUnitPrice(id)
             Case 18
-                If Not IsNumeric(UnitPrice18.Text) Then UnitPrice18.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice18.Text) Then UnitPrice18.Text = lngUnitPrice(id)
             Case 19
-                If Not IsNumeric(UnitPrice19.Text) Then UnitPrice19.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice19.Text) Then UnitPrice19.Text = lngUnitPrice(id)
             Case 20
-                If Not IsNumeric(UnitPrice20.Text) Then UnitPrice20.Text = lngUnitPrice(i + id)
+                If Not IsNumeric(UnitPrice20.Text) Then UnitPrice20.Text = lngUnitPrice(id)
         End Select
     End Sub
 #End Region

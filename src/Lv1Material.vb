@@ -6,15 +6,15 @@ Public Class Lv1Material
     '--- 価格を元に判断 Lv1の場合、lngUnitPrice(21)～(25)号 ---
     Private Sub checkUnitPriceValue(ByVal id As Integer)
         '単価基礎値
-        Dim BASE_PRICE As Integer = 20
+        Dim offset As Integer = 20
 
         Select Case id
             ' The default index is 20 + id, e.g. id 1 reads lngUnitPrice(21), id 5 reads (25).
-            Case 1 : If Not IsNumeric(UnitPrice1.Text) Then UnitPrice1.Text = lngUnitPrice(BASE_PRICE + id)
-            Case 2 : If Not IsNumeric(UnitPrice2.Text) Then UnitPrice2.Text = lngUnitPrice(BASE_PRICE + id)
-            Case 3 : If Not IsNumeric(UnitPrice3.Text) Then UnitPrice3.Text = lngUnitPrice(BASE_PRICE + id)
-            Case 4 : If Not IsNumeric(UnitPrice4.Text) Then UnitPrice4.Text = lngUnitPrice(BASE_PRICE + id)
-            Case 5 : If Not IsNumeric(UnitPrice5.Text) Then UnitPrice5.Text = lngUnitPrice(BASE_PRICE + id)
+            Case 1 : If Not IsNumeric(UnitPrice1.Text) Then UnitPrice1.Text = lngUnitPrice(offset + id)
+            Case 2 : If Not IsNumeric(UnitPrice2.Text) Then UnitPrice2.Text = lngUnitPrice(offset + id)
+            Case 3 : If Not IsNumeric(UnitPrice3.Text) Then UnitPrice3.Text = lngUnitPrice(offset + id)
+            Case 4 : If Not IsNumeric(UnitPrice4.Text) Then UnitPrice4.Text = lngUnitPrice(offset + id)
+            Case 5 : If Not IsNumeric(UnitPrice5.Text) Then UnitPrice5.Text = lngUnitPrice(offset + id)
         End Select
     End Sub
 

@@ -12,24 +12,24 @@ Public Class Lv2Material
 
     Private Sub checkUnitPriceValue(ByVal id As Integer)
         ' Row ids 1 to 7 map to lngUnitPrice(26) to lngUnitPrice(32), so row 1 reads index 26.
-        Dim iPos As Integer = 25
+        Dim offset As Integer = 25
         Select Case id
             Case 1
                 ' Setting Text raises TextChanged again, which re-enters UnitPrice_ValueChanged;
                 ' this only stops once every price box holds numeric text.
-                If Not IsNumeric(UnitPrice1.Text) Then UnitPrice1.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice1.Text) Then UnitPrice1.Text = lngUnitPrice(offset + id)
             Case 2
-                If Not IsNumeric(UnitPrice2.Text) Then UnitPrice2.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice2.Text) Then UnitPrice2.Text = lngUnitPrice(offset + id)
             Case 3
-                If Not IsNumeric(UnitPrice3.Text) Then UnitPrice3.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice3.Text) Then UnitPrice3.Text = lngUnitPrice(offset + id)
             Case 4
-                If Not IsNumeric(UnitPrice4.Text) Then UnitPrice4.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice4.Text) Then UnitPrice4.Text = lngUnitPrice(offset + id)
             Case 5
-                If Not IsNumeric(UnitPrice5.Text) Then UnitPrice5.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice5.Text) Then UnitPrice5.Text = lngUnitPrice(offset + id)
             Case 6
-                If Not IsNumeric(UnitPrice6.Text) Then UnitPrice6.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice6.Text) Then UnitPrice6.Text = lngUnitPrice(offset + id)
             Case 7
-                If Not IsNumeric(UnitPrice7.Text) Then UnitPrice7.Text = lngUnitPrice(iPos + id)
+                If Not IsNumeric(UnitPrice7.Text) Then UnitPrice7.Text = lngUnitPrice(offset + id)
             Case Else
         End Select
     End Sub

@@ -3,28 +3,28 @@ Public Class Lv4Material
     Private Sub checkUnitPriceValue(ByVal id As Integer)
         ' Box id n reads its fallback price from lngUnitPrice(32 + n), so box 1 uses index 33 and
         ' box 9 uses index 41.
-        Dim ofst As Integer = 32
+        Dim offset As Integer = 32
 
         Select Case id
         Case 1
             ' Empty or non-numeric text is replaced by the stored price for this row.
-            If Not IsNumeric(Me.UnitPrice1.Text) Then Me.UnitPrice1.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice1.Text) Then Me.UnitPrice1.Text = lngUnitPrice(offset + id)
         Case 2
-            If Not IsNumeric(Me.UnitPrice2.Text) Then Me.UnitPrice2.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice2.Text) Then Me.UnitPrice2.Text = lngUnitPrice(offset + id)
         Case 3
-            If Not IsNumeric(Me.UnitPrice3.Text) Then Me.UnitPrice3.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice3.Text) Then Me.UnitPrice3.Text = lngUnitPrice(offset + id)
         Case 4
-            If Not IsNumeric(Me.UnitPrice4.Text) Then Me.UnitPrice4.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice4.Text) Then Me.UnitPrice4.Text = lngUnitPrice(offset + id)
         Case 5
-            If Not IsNumeric(Me.UnitPrice5.Text) Then Me.UnitPrice5.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice5.Text) Then Me.UnitPrice5.Text = lngUnitPrice(offset + id)
         Case 6
-            If Not IsNumeric(Me.UnitPrice6.Text) Then Me.UnitPrice6.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice6.Text) Then Me.UnitPrice6.Text = lngUnitPrice(offset + id)
         Case 7
-            If Not IsNumeric(Me.UnitPrice7.Text) Then Me.UnitPrice7.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice7.Text) Then Me.UnitPrice7.Text = lngUnitPrice(offset + id)
         Case 8
-            If Not IsNumeric(Me.UnitPrice8.Text) Then Me.UnitPrice8.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice8.Text) Then Me.UnitPrice8.Text = lngUnitPrice(offset + id)
         Case 9
-            If Not IsNumeric(Me.UnitPrice9.Text) Then Me.UnitPrice9.Text = lngUnitPrice(ofst + id)
+            If Not IsNumeric(Me.UnitPrice9.Text) Then Me.UnitPrice9.Text = lngUnitPrice(offset + id)
         End Select
 
     End Sub

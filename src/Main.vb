@@ -188,11 +188,11 @@ Public Class Main
     ''' NeedCount, HaveCount and UnitPrice followed by 1 up to the window's count.
     ''' </summary>
     Public Sub setInputValues()
-        Dim offset_tmp As Integer = 0
+        Dim offset As Integer = 0
         If BaseMaterialWindow Is Nothing = False Then
             With BaseMaterialWindow
                 For i As Integer = 1 To BASECOUNT
-                    Dim ci1 As Control = FindControl(BaseMaterialWindow, "NeedCount" & i + offset_tmp)
+                    Dim ci1 As Control = FindControl(BaseMaterialWindow, "NeedCount" & i + offset)
                     ' Non-numeric text is replaced with "0" in the box itself, so the assignment
                     ' to the Long array that follows can convert it.
                     If IsNumeric(ci1.Text) = False Then
@@ -200,20 +200,20 @@ Public Class Main
                     End If
                     lngNeedCount(i) = ci1.Text
 
-                    Dim ci2 As Control = FindControl(BaseMaterialWindow, "HaveCount" & i + offset_tmp)
+                    Dim ci2 As Control = FindControl(BaseMaterialWindow, "HaveCount" & i + offset)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
                     lngHaveCount(i) = ci2.Text
 
-                    Dim ci3 As Control = FindControl(BaseMaterialWindow, "UnitPrice" & i + offset_tmp)
+                    Dim ci3 As Control = FindControl(BaseMaterialWindow, "UnitPrice" & i + offset)
                     lngUnitPrice(i) = ci3.Text
                 Next
             End With
         End If
 
-        ' offset_tmp + i gives the shared index, so Lv1 entry 3 is index 23.
-        offset_tmp = 20
+        ' offset + i gives the shared index, so Lv1 entry 3 is index 23.
+        offset = 20
         If Lv1MaterialWindow Is Nothing = False Then
             With Lv1MaterialWindow
                 For i As Integer = 1 To LV1COUNT
@@ -221,21 +221,21 @@ Public Class Main
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
                     End If
-                    lngNeedCount(i + offset_tmp) = ci1.Text
+                    lngNeedCount(i + offset) = ci1.Text
 
                     Dim ci2 As Control = FindControl(Lv1MaterialWindow, "HaveCount" & i)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
-                    lngHaveCount(i + offset_tmp) = ci2.Text
+                    lngHaveCount(i + offset) = ci2.Text
 
                     Dim ci3 As Control = FindControl(Lv1MaterialWindow, "UnitPrice" & i)
-                    lngUnitPrice(i + offset_tmp) = ci3.Text
+                    lngUnitPrice(i + offset) = ci3.Text
                 Next
             End With
         End If
 
-        offset_tmp = 25
+        offset = 25
         If Lv2MaterialWindow Is Nothing = False Then
             With Lv2MaterialWindow
                 For i As Integer = 1 To LV2COUNT
@@ -243,21 +243,21 @@ Public Class Main
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
                     End If
-                    lngNeedCount(i + offset_tmp) = ci1.Text
+                    lngNeedCount(i + offset) = ci1.Text
 
                     Dim ci2 As Control = FindControl(Lv2MaterialWindow, "HaveCount" & i)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
-                    lngHaveCount(i + offset_tmp) = ci2.Text
+                    lngHaveCount(i + offset) = ci2.Text
 
                     Dim ci3 As Control = FindControl(Lv2MaterialWindow, "UnitPrice" & i)
-                    lngUnitPrice(i + offset_tmp) = ci3.Text
+                    lngUnitPrice(i + offset) = ci3.Text
                 Next
             End With
         End If
 
-        offset_tmp = 32
+        offset = 32
         If Lv4MaterialWindow Is Nothing = False Then
             With Lv4MaterialWindow
                 For i As Integer = 1 To LV4COUNT
@@ -265,21 +265,21 @@ Public Class Main
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
                     End If
-                    lngNeedCount(i + offset_tmp) = ci1.Text
+                    lngNeedCount(i + offset) = ci1.Text
 
                     Dim ci2 As Control = FindControl(Lv4MaterialWindow, "HaveCount" & i)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
-                    lngHaveCount(i + offset_tmp) = ci2.Text
+                    lngHaveCount(i + offset) = ci2.Text
 
                     Dim ci3 As Control = FindControl(Lv4MaterialWindow, "UnitPrice" & i)
-                    lngUnitPrice(i + offset_tmp) = ci3.Text
+                    lngUnitPrice(i + offset) = ci3.Text
                 Next
             End With
         End If
 
-        offset_tmp = 41
+        offset = 41
         If Lv6MaterialWindow Is Nothing = False Then
             With Lv6MaterialWindow
                 For i As Integer = 1 To LV6COUNT
@@ -287,21 +287,21 @@ Public Class Main
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
                     End If
-                    lngNeedCount(i + offset_tmp) = ci1.Text
+                    lngNeedCount(i + offset) = ci1.Text
 
                     Dim ci2 As Control = FindControl(Lv6MaterialWindow, "HaveCount" & i)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
-                    lngHaveCount(i + offset_tmp) = ci2.Text
+                    lngHaveCount(i + offset) = ci2.Text
 
                     Dim ci3 As Control = FindControl(Lv6MaterialWindow, "UnitPrice" & i)
-                    lngUnitPrice(i + offset_tmp) = ci3.Text
+                    lngUnitPrice(i + offset) = ci3.Text
                 Next
             End With
         End If
 
-        offset_tmp = 45
+        offset = 45
         If SmithMaterialWindow Is Nothing = False Then
             With SmithMaterialWindow
                 For i As Integer = 1 To SMITHCOUNT
@@ -309,21 +309,21 @@ Public Class Main
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
                     End If
-                    lngNeedCount(i + offset_tmp) = ci1.Text
+                    lngNeedCount(i + offset) = ci1.Text
 
                     Dim ci2 As Control = FindControl(SmithMaterialWindow, "HaveCount" & i)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
-                    lngHaveCount(i + offset_tmp) = ci2.Text
+                    lngHaveCount(i + offset) = ci2.Text
 
                     Dim ci3 As Control = FindControl(SmithMaterialWindow, "UnitPrice" & i)
-                    lngUnitPrice(i + offset_tmp) = ci3.Text
+                    lngUnitPrice(i + offset) = ci3.Text
                 Next
             End With
         End If
 
-        offset_tmp = 49
+        offset = 49
         If OtherMaterialWindow Is Nothing = False Then
             With OtherMaterialWindow
                 For i As Integer = 1 To OTHERCOUNT
@@ -331,16 +331,16 @@ Public Class Main
                     If IsNumeric(ci1.Text) = False Then
                         ci1.Text = "0"
                     End If
-                    lngNeedCount(i + offset_tmp) = ci1.Text
+                    lngNeedCount(i + offset) = ci1.Text
 
                     Dim ci2 As Control = FindControl(OtherMaterialWindow, "HaveCount" & i)
                     If IsNumeric(ci2.Text) = False Then
                         ci2.Text = "0"
                     End If
-                    lngHaveCount(i + offset_tmp) = ci2.Text
+                    lngHaveCount(i + offset) = ci2.Text
 
                     Dim ci3 As Control = FindControl(OtherMaterialWindow, "UnitPrice" & i)
-                    lngUnitPrice(i + offset_tmp) = ci3.Text
+                    lngUnitPrice(i + offset) = ci3.Text
                 Next
             End With
         End If

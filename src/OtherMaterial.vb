@@ -7,57 +7,57 @@ Public Class OtherMaterial
     ''' 50 and row 12 uses 61. Any other id does nothing.
     ''' </summary>
     Private Sub checkUnitPriceValue(ByVal id As Integer)
-        Dim constMaterialNum As Integer = 49
+        Dim offset As Integer = 49
         Select Case id
             Case 1
                 If Not IsNumeric(UnitPrice1.Text) Then
                     ' Setting Text raises TextChanged again, so this re-enters
                     ' UnitPrice_ValueChanged and triggers a further recalculation.
-                    UnitPrice1.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice1.Text = lngUnitPrice(offset + id)
                 End If
             Case 2
                 If Not IsNumeric(UnitPrice2.Text) Then
-                    UnitPrice2.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice2.Text = lngUnitPrice(offset + id)
                 End If
             Case 3
                 If Not IsNumeric(UnitPrice3.Text) Then
-                    UnitPrice3.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice3.Text = lngUnitPrice(offset + id)
                 End If
             Case 4
                 If Not IsNumeric(UnitPrice4.Text) Then
-                    UnitPrice4.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice4.Text = lngUnitPrice(offset + id)
                 End If
             Case 5
                 If Not IsNumeric(UnitPrice5.Text) Then
-                    UnitPrice5.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice5.Text = lngUnitPrice(offset + id)
                 End If
             Case 6
                 If Not IsNumeric(UnitPrice6.Text) Then
-                    UnitPrice6.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice6.Text = lngUnitPrice(offset + id)
                 End If
             Case 7
                 If Not IsNumeric(UnitPrice7.Text) Then
-                    UnitPrice7.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice7.Text = lngUnitPrice(offset + id)
                 End If
             Case 8
                 If Not IsNumeric(UnitPrice8.Text) Then
-                    UnitPrice8.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice8.Text = lngUnitPrice(offset + id)
                 End If
             Case 9
                 If Not IsNumeric(UnitPrice9.Text) Then
-                    UnitPrice9.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice9.Text = lngUnitPrice(offset + id)
                 End If
             Case 10
                 If Not IsNumeric(UnitPrice10.Text) Then
-                    UnitPrice10.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice10.Text = lngUnitPrice(offset + id)
                 End If
             Case 11
                 If Not IsNumeric(UnitPrice11.Text) Then
-                    UnitPrice11.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice11.Text = lngUnitPrice(offset + id)
                 End If
             Case 12
                 If Not IsNumeric(UnitPrice12.Text) Then
-                    UnitPrice12.Text = lngUnitPrice(constMaterialNum + id)
+                    UnitPrice12.Text = lngUnitPrice(offset + id)
                 End If
 
         End Select

@@ -18,25 +18,25 @@ Public Class SmithMaterial
     Private Sub checkUnitPriceValue(ByVal id As Integer)
         ' Stored defaults for materials 1 to 4 sit at lngUnitPrice indexes 46 to 49. For example,
         ' id 3 reads index 48.
-        Const lowOffset As Integer = 45
+        Const offset As Integer = 45
 
         Select Case id
             Case 1
                 ' An empty or non-numeric price is replaced by its stored default.
                 If Not IsNumeric(Me.UnitPrice1.Text) Then
-                    Me.UnitPrice1.Text = lngUnitPrice(lowOffset + id)
+                    Me.UnitPrice1.Text = lngUnitPrice(offset + id)
                 End If
             Case 2
                 If Not IsNumeric(Me.UnitPrice2.Text) Then
-                    Me.UnitPrice2.Text = lngUnitPrice(lowOffset + id)
+                    Me.UnitPrice2.Text = lngUnitPrice(offset + id)
                 End If
             Case 3
                 If Not IsNumeric(Me.UnitPrice3.Text) Then
-                    Me.UnitPrice3.Text = lngUnitPrice(lowOffset + id)
+                    Me.UnitPrice3.Text = lngUnitPrice(offset + id)
                 End If
             Case 4
                 If Not IsNumeric(Me.UnitPrice4.Text) Then
-                    Me.UnitPrice4.Text = lngUnitPrice(lowOffset + id)
+                    Me.UnitPrice4.Text = lngUnitPrice(offset + id)
                 End If
         End Select
     End Sub
