@@ -748,10 +748,8 @@ Public Class Main
         Dim up As String
         up = config.UnitPrice
 
-        Dim tmp() As String = New String(ALLCOUNT) {}
-        ' Split sizes the array from the saved string and replaces the one allocated above. A
-        ' string with fewer than 62 fields makes the reads below throw IndexOutOfRangeException.
-        tmp = up.Split(",")
+        ' A string with fewer than 62 fields makes the reads below throw IndexOutOfRangeException.
+        Dim tmp() As String = up.Split(",")
         With BaseMaterialWindow
             .UnitPrice1.Text = tmp(1)
             .UnitPrice2.Text = tmp(2)
@@ -847,11 +845,9 @@ Public Class Main
         toggleTargetWindowVisible(7)
 
         ' Field 0 is the main window, and fields 1 to 7 are the material windows by window number.
-        Dim px() As String = New String(7) {}
-        px = config.PosX.Split(",")
+        Dim px() As String = config.PosX.Split(",")
 
-        Dim py() As String = New String(7) {}
-        py = config.PosY.Split(",")
+        Dim py() As String = config.PosY.Split(",")
 
         posX = Int(px(0))
         posY = Int(py(0))
@@ -1008,12 +1004,9 @@ Public Class Main
         Dim have As String
         have = userdata.HaveCount
 
-        Dim tmpNeed(ALLCOUNT) As String
-        Dim tmpHave(ALLCOUNT) As String
-        ' Split replaces the arrays allocated above. A file with fewer than 62 fields makes the
-        ' reads below throw IndexOutOfRangeException.
-        tmpNeed = need.Split(",")
-        tmpHave = have.Split(",")
+        ' A file with fewer than 62 fields makes the reads below throw IndexOutOfRangeException.
+        Dim tmpNeed() As String = need.Split(",")
+        Dim tmpHave() As String = have.Split(",")
 
         With BaseMaterialWindow
             .HaveCount1.Value = tmpHave(1)
